@@ -11,8 +11,9 @@ Public Class VConsole
         GameNatives.Register(lua, AddressOf WriteLine)
         Try
             Dim result = lua.DoString(main.CodeBox.Text)
-            If result.Type = DataType.Table AndAlso result.Table.Get("tick").Type = DataType.Function Then
-                lua.Call(result.Table.Get("tick"))
+            Dim tick = If(result.Type = DataType.Table, result.Table.Get("tick"), DynValue.Nil)
+            If tick.Type = DataType.Function Then
+                lua.Call(tick)
             End If
             WriteLine("Script finished.")
         Catch ex As InterpreterException
