@@ -5,7 +5,7 @@ Public Class playerModel
 
         ' The leading line break puts the statement on its own line, so an empty editor starts
         ' with a blank line. Every click appends, and nothing removes an earlier model line.
-        CodeText = main.CodeBox.Text & vbCrLf & "PLAYER.SET_PLAYER_MODEL(player, GAMEPLAY.GET_HASH_KEY(u_m_y_zombie_01))"
+        CodeText = main.CodeBox.Text & vbCrLf & "PLAYER.SET_PLAYER_MODEL(player, GAMEPLAY.GET_HASH_KEY(""u_m_y_zombie_01""))"
 
         main.CodeBox.Text = CodeText
 
@@ -15,7 +15,7 @@ Public Class playerModel
     Private Sub nikoModel_Click(sender As Object, e As EventArgs) Handles nikoModel.Click
         Dim CodeText As String
 
-        CodeText = main.CodeBox.Text & vbCrLf & "PLAYER.SET_PLAYER_MODEL(player, GAMEPLAY.GET_HASH_KEY(mp_m_niko_01))"
+        CodeText = main.CodeBox.Text & vbCrLf & "PLAYER.SET_PLAYER_MODEL(player, GAMEPLAY.GET_HASH_KEY(""mp_m_niko_01""))"
 
         main.CodeBox.Text = CodeText
 
@@ -25,7 +25,7 @@ Public Class playerModel
     Private Sub hookerModel_Click(sender As Object, e As EventArgs) Handles hookerModel.Click
         Dim CodeText As String
 
-        CodeText = main.CodeBox.Text & vbCrLf & "PLAYER.SET_PLAYER_MODEL(player, GAMEPLAY.GET_HASH_KEY(s_f_y_factory_01))"
+        CodeText = main.CodeBox.Text & vbCrLf & "PLAYER.SET_PLAYER_MODEL(player, GAMEPLAY.GET_HASH_KEY(""s_f_y_factory_01""))"
 
         main.CodeBox.Text = CodeText
 
@@ -35,7 +35,7 @@ Public Class playerModel
     Private Sub janitorModel_Click(sender As Object, e As EventArgs) Handles janitorModel.Click
         Dim CodeText As String
 
-        CodeText = main.CodeBox.Text & vbCrLf & "PLAYER.SET_PLAYER_MODEL(player, GAMEPLAY.GET_HASH_KEY(s_m_m_janitor))"
+        CodeText = main.CodeBox.Text & vbCrLf & "PLAYER.SET_PLAYER_MODEL(player, GAMEPLAY.GET_HASH_KEY(""s_m_m_janitor""))"
 
         main.CodeBox.Text = CodeText
 

@@ -16,7 +16,7 @@ Public Class startLUAwin
 
     Private Sub insVehVar_Click(sender As Object, e As EventArgs) Handles insVehVar.Click
         Dim TextBuilder As String
-        TextBuilder = main.CodeBox.Text & vbNewLine & "local currentVehicle = PED.GET_VEHICLE_PED_IS_USING(playerID)" & vbNewLine & "local vehicleSpeed = ENTITY.GET_ENTITY_SPEED(currentVehicle)"
+        TextBuilder = main.CodeBox.Text & vbNewLine & "local currentVehicle = PED.GET_VEHICLE_PED_IS_USING(player)" & vbNewLine & "local vehicleSpeed = ENTITY.GET_ENTITY_SPEED(currentVehicle)"
         main.CodeBox.Text = TextBuilder
     End Sub
 

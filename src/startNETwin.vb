@@ -227,6 +227,9 @@ namespace ModName
         }
         private void OnTick(object sender, EventArgs e) // This is where most of your script goes
         {
+            if (active == true) 
+            {
+            
             "
         main.CodeBox.Text = ahh
     End Sub

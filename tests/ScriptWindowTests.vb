@@ -48,7 +48,7 @@ Public Class ScriptWindowTests
 
         Assert.Equal(start & vbCrLf &
                      "local player = PLAYER.GET_PLAYER_PED(playerID)" & vbCrLf & "local playerPedID = PLAYER.PLAYER_PED_ID(player)" & vbCrLf &
-                     "local currentVehicle = PED.GET_VEHICLE_PED_IS_USING(playerID)" & vbCrLf & "local vehicleSpeed = ENTITY.GET_ENTITY_SPEED(currentVehicle)" & vbCrLf &
+                     "local currentVehicle = PED.GET_VEHICLE_PED_IS_USING(player)" & vbCrLf & "local vehicleSpeed = ENTITY.GET_ENTITY_SPEED(currentVehicle)" & vbCrLf &
                      vbCrLf & "end" & vbCrLf & vbCrLf & "return modname", Forms.main.CodeBox.Text)
 
         lua.resetCode.PerformClick()
@@ -76,13 +76,15 @@ Public Class ScriptWindowTests
 
     <Fact>
     Public Sub ModelButtonAppendsItsLineAndClosesTheDialog()
-        Forms.main.CodeBox.Text = "x"
-        OpenLuaWindow().changeModel.PerformClick()
+        Forms.main.CodeBox.Text = "local player = 1"
+        Dim lua = OpenLuaWindow()
+        lua.changeModel.PerformClick()
         Dim dialog = Opened(Of playerModel)()
         dialog.zombieModel.PerformClick()
 
-        Assert.Equal("x" & vbCrLf & "PLAYER.SET_PLAYER_MODEL(player, GAMEPLAY.GET_HASH_KEY(u_m_y_zombie_01))", Forms.main.CodeBox.Text)
+        Assert.Equal("local player = 1" & vbCrLf & "PLAYER.SET_PLAYER_MODEL(player, GAMEPLAY.GET_HASH_KEY(""u_m_y_zombie_01""))", Forms.main.CodeBox.Text)
         Assert.True(dialog.IsDisposed)
+        Assert.Contains("GAMEPLAY.GET_HASH_KEY(u_m_y_zombie_01)" & vbCrLf & "PLAYER.SET_PLAYER_MODEL(1, 0)", DebugScript(lua))
     End Sub
 
     <Fact>
@@ -115,6 +117,6 @@ Public Class ScriptWindowTests
                      "            }" & vbLf & "        }" & vbLf & "    }" & vbLf & "}", Forms.main.CodeBox.Text)
 
         net.resetCode.PerformClick()
-        Assert.Equal(template.Substring(0, template.IndexOf("if (active == true)")), Forms.main.CodeBox.Text)
+        Assert.Equal(template, Forms.main.CodeBox.Text)
     End Sub
 End Class
