@@ -36,13 +36,21 @@ Public Class saveFile
     End Sub
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
-        ' Only the exact placeholder text is refused; any other text goes to File.Create.
+        ' The placeholder text is refused, and so is any path that File.Create cannot create.
         If saveLocation.Text = "Enter Path To Save" Then
             MsgBox("Please Enter a Valid Path!")
         Else
             Dim path = saveLocation.Text
-            ' File.Create overwrites an existing file, and throws on an empty or invalid path.
-            Dim fs As FileStream = File.Create(path)
+            ' File.Create overwrites an existing file, and throws on an empty, invalid or
+            ' inaccessible path.
+            Dim fs As FileStream
+            Try
+                fs = File.Create(path)
+            Catch ex As Exception When TypeOf ex Is ArgumentException OrElse TypeOf ex Is IOException OrElse
+                                       TypeOf ex Is UnauthorizedAccessException OrElse TypeOf ex Is NotSupportedException
+                MsgBox("Please Enter a Valid Path!")
+                Return
+            End Try
             ' GetBytes never adds the byte order mark, even with True, so the file starts with the
             ' script text itself.
             Dim info As Byte() = New UTF8Encoding(True).GetBytes(main.CodeBox.Text)

@@ -21,11 +21,14 @@ Public Class SaveFileTests
     End Sub
 
     <Fact>
-    Public Sub UntouchedPlaceholderPathIsRefusedAndNothingIsWritten()
+    Public Sub PlaceholderEmptyOrUncreatablePathIsRefusedAndNothingIsWritten()
         Dim dialog = OpenSaveDialog()
+        For Each path In {dialog.saveLocation.Text, "", IO.Path.Combine(IO.Path.GetTempPath(), "no-such-folder", "script.lua")}
+            dialog.saveLocation.Text = path
 
-        Assert.Equal("Please Enter a Valid Path!", MessageShownBy(Sub() Raise(dialog.btnSave, "OnClick")))
-        Assert.False(File.Exists(dialog.saveLocation.Text))
-        Assert.True(dialog.Visible)
+            Assert.Equal("Please Enter a Valid Path!", MessageShownBy(Sub() Raise(dialog.btnSave, "OnClick")))
+            Assert.False(File.Exists(path))
+            Assert.True(dialog.Visible)
+        Next
     End Sub
 End Class
