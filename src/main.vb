@@ -17,7 +17,7 @@ Public Class main
     ''' The form has no border, so dragging is done by hand. Only presses on the form's own surface
     ''' start a drag; child controls do not raise these events.
     ''' </summary>
-    Private Sub Form1_MouseDown(sender As Object, e As MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub main_MouseDown(sender As Object, e As MouseEventArgs) Handles MyBase.MouseDown
         If e.Button = MouseButtons.Left Then
             IsFormBeingDragged = True
             MouseDownX = e.X
@@ -25,13 +25,13 @@ Public Class main
         End If
     End Sub
 
-    Private Sub Form1_MouseUp(sender As Object, e As MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub main_MouseUp(sender As Object, e As MouseEventArgs) Handles MyBase.MouseUp
         If e.Button = MouseButtons.Left Then
             IsFormBeingDragged = False
         End If
     End Sub
 
-    Private Sub Form1_MouseMove(sender As Object, e As MouseEventArgs) Handles MyBase.MouseMove
+    Private Sub main_MouseMove(sender As Object, e As MouseEventArgs) Handles MyBase.MouseMove
         If IsFormBeingDragged Then
             Dim temp As Point = New Point()
             ' e.X is relative to the form, which moves with the pointer, so the press offset stays
@@ -115,16 +115,16 @@ Public Class main
         form.Show()
     End Sub
 
-    Private Sub Label2_Click(sender As Object, e As EventArgs) Handles btnNetMenu.Click
+    Private Sub btnNetMenu_Click(sender As Object, e As EventArgs) Handles btnNetMenu.Click
         Dim form As New startNETwin()
         form.Show()
         MessageBox.Show(".NET Script editor is in beta. Please report bugs & dont expect much as of now.")
     End Sub
 
-    Private Sub Label2_MouseEnter(sender As Object, e As EventArgs) Handles btnNetMenu.MouseEnter
+    Private Sub btnNetMenu_MouseEnter(sender As Object, e As EventArgs) Handles btnNetMenu.MouseEnter
         txtPanel2.BackColor = Color.RosyBrown
     End Sub
-    Private Sub Label2_MouseLeave(sender As Object, e As EventArgs) Handles btnNetMenu.MouseLeave
+    Private Sub btnNetMenu_MouseLeave(sender As Object, e As EventArgs) Handles btnNetMenu.MouseLeave
 
         txtPanel2.BackColor = Color.DimGray
     End Sub

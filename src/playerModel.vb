@@ -105,7 +105,7 @@ Public Class playerModel
     ''' Only presses on the bare form surface start a drag. Presses on the buttons, label or close
     ''' icon go to those controls instead.
     ''' </summary>
-    Private Sub Form1_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
+    Private Sub playerModel_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
         If e.Button = MouseButtons.Left Then
             IsFormBeingDragged = True
 
@@ -114,13 +114,13 @@ Public Class playerModel
         End If
     End Sub
 
-    Private Sub Form1_MouseUp(sender As Object, e As MouseEventArgs) Handles Me.MouseUp
+    Private Sub playerModel_MouseUp(sender As Object, e As MouseEventArgs) Handles Me.MouseUp
         If e.Button = MouseButtons.Left Then
             IsFormBeingDragged = False
         End If
     End Sub
 
-    Private Sub Form1_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
+    Private Sub playerModel_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
         If IsFormBeingDragged Then
             Dim temp As Point = New Point
             ' The cursor stays at the same client point while dragging, so the offset since the

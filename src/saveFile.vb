@@ -15,7 +15,7 @@ Public Class saveFile
 
     End Sub
 
-    Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles btnBrowse.Click
+    Private Sub btnBrowse_Click(sender As Object, e As EventArgs) Handles btnBrowse.Click
         ' On Cancel the typed path stays unchanged.
         If saveFileDialog.ShowDialog() = DialogResult.OK Then
             saveLocation.Text = saveFileDialog.FileName
@@ -100,7 +100,7 @@ Public Class saveFile
         txtSave.Hide()
     End Sub
 
-    Private Sub Form1_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
+    Private Sub saveFile_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Me.IsFormBeingDragged = True
             Me.MouseDownX = e.X
@@ -108,13 +108,13 @@ Public Class saveFile
         End If
     End Sub
 
-    Private Sub Form1_MouseUp(sender As Object, e As MouseEventArgs) Handles Me.MouseUp
+    Private Sub saveFile_MouseUp(sender As Object, e As MouseEventArgs) Handles Me.MouseUp
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Me.IsFormBeingDragged = False
         End If
     End Sub
 
-    Private Sub Form1_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
+    Private Sub saveFile_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
         If Me.IsFormBeingDragged Then
             Dim temp As Point = New Point
             temp = Me.Location

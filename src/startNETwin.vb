@@ -4,7 +4,7 @@ Public Class startNETwin
     Private MouseDownX As Integer
     Private MouseDownY As Integer
 
-    Private Sub Form1_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
+    Private Sub startNETwin_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
         If e.Button = MouseButtons.Left Then
             IsFormBeingDragged = True
             MouseDownX = e.X
@@ -13,14 +13,14 @@ Public Class startNETwin
     End Sub
 
 
-    Private Sub Form1_MouseUp(sender As Object, e As MouseEventArgs) Handles Me.MouseUp
+    Private Sub startNETwin_MouseUp(sender As Object, e As MouseEventArgs) Handles Me.MouseUp
         If e.Button = MouseButtons.Left Then
             IsFormBeingDragged = False
         End If
     End Sub
 
 
-    Private Sub Form1_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
+    Private Sub startNETwin_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
         If IsFormBeingDragged Then
             Dim temp As Point = New Point()
             temp.X = Me.Location.X + (e.X - MouseDownX)
@@ -42,7 +42,7 @@ Public Class startNETwin
         btnClose.BackColor = Color.Empty
     End Sub
 
-    Private Sub startLUAwin_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub startNETwin_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Panel1.Hide()
         Panel2.Hide()
         Panel3.Hide()

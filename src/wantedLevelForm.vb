@@ -7,19 +7,19 @@ Public Class wantedLevelForm
     ''' <summary>
     ''' The form has no border, so a left-button drag on the form moves it.
     ''' </summary>
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseDown
+    Private Sub wantedLevelForm_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseDown
         If e.Button <> MouseButtons.Left Then Exit Sub
         IsFormBeingDragged = True
         MouseDownX = e.X
         MouseDownY = e.Y
     End Sub
 
-    Private Sub Form1_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseUp
+    Private Sub wantedLevelForm_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseUp
         If e.Button <> MouseButtons.Left Then Exit Sub
         IsFormBeingDragged = False
     End Sub
 
-    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseMove
+    Private Sub wantedLevelForm_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseMove
         If IsFormBeingDragged Then
             Dim Temp As Point
             Temp = Me.Location

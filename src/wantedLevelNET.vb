@@ -7,19 +7,19 @@ Public Class wantedLevelNET
     ''' <summary>
     ''' A left-button drag moves this borderless form.
     ''' </summary>
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseDown
+    Private Sub wantedLevelNET_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseDown
         If e.Button <> MouseButtons.Left Then Exit Sub
         IsFormBeingDragged = True
         MouseDownX = e.X
         MouseDownY = e.Y
     End Sub
 
-    Private Sub Form1_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseUp
+    Private Sub wantedLevelNET_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseUp
         If e.Button <> MouseButtons.Left Then Exit Sub
         IsFormBeingDragged = False
     End Sub
 
-    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseMove
+    Private Sub wantedLevelNET_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseMove
         If IsFormBeingDragged Then
             Dim Temp As Point
             Temp = Me.Location
