@@ -3,8 +3,7 @@ Public Class luaFunctions
     Private Sub explodeVeh_Click(sender As Object, e As EventArgs) Handles explodeVeh.Click
         ' The break goes before the new call, so an empty box starts with a blank line; repeated
         ' clicks append duplicate calls.
-        Dim currentCode As String = main.CodeBox.Text + vbCrLf + "VEHICLE.EXPLODE_VEHICLE(currentVehicle)"
-        main.CodeBox.Text = currentCode
+        main.CodeBox.Text = main.CodeBox.Text + vbCrLf + "VEHICLE.EXPLODE_VEHICLE(currentVehicle)"
     End Sub
 
     Private Sub setWantedLvl_Click(sender As Object, e As EventArgs) Handles setWantedLvl.Click
@@ -19,7 +18,6 @@ Public Class luaFunctions
     End Sub
 
     Private Sub playerInvincable_Click(sender As Object, e As EventArgs) Handles playerInvincable.Click
-        Dim currentCode As String = main.CodeBox.Text + vbCrLf + "PLAYER.SET_PLAYER_INVINCIBLE(player, true)"
-        main.CodeBox.Text = currentCode
+        main.CodeBox.Text = main.CodeBox.Text + vbCrLf + "PLAYER.SET_PLAYER_INVINCIBLE(player, true)"
     End Sub
 End Class

@@ -1,43 +1,27 @@
 Public Class playerModel
 
     Private Sub zombieModel_Click(sender As Object, e As EventArgs) Handles zombieModel.Click
-        Dim CodeText As String
-
         ' The leading line break puts the statement on its own line, so an empty editor starts
         ' with a blank line. Every click appends, and nothing removes an earlier model line.
-        CodeText = main.CodeBox.Text & vbCrLf & "PLAYER.SET_PLAYER_MODEL(player, GAMEPLAY.GET_HASH_KEY(""u_m_y_zombie_01""))"
-
-        main.CodeBox.Text = CodeText
+        main.CodeBox.Text = main.CodeBox.Text & vbCrLf & "PLAYER.SET_PLAYER_MODEL(player, GAMEPLAY.GET_HASH_KEY(""u_m_y_zombie_01""))"
 
         Me.Close()
     End Sub
 
     Private Sub nikoModel_Click(sender As Object, e As EventArgs) Handles nikoModel.Click
-        Dim CodeText As String
-
-        CodeText = main.CodeBox.Text & vbCrLf & "PLAYER.SET_PLAYER_MODEL(player, GAMEPLAY.GET_HASH_KEY(""mp_m_niko_01""))"
-
-        main.CodeBox.Text = CodeText
+        main.CodeBox.Text = main.CodeBox.Text & vbCrLf & "PLAYER.SET_PLAYER_MODEL(player, GAMEPLAY.GET_HASH_KEY(""mp_m_niko_01""))"
 
         Me.Close()
     End Sub
 
     Private Sub hookerModel_Click(sender As Object, e As EventArgs) Handles hookerModel.Click
-        Dim CodeText As String
-
-        CodeText = main.CodeBox.Text & vbCrLf & "PLAYER.SET_PLAYER_MODEL(player, GAMEPLAY.GET_HASH_KEY(""s_f_y_factory_01""))"
-
-        main.CodeBox.Text = CodeText
+        main.CodeBox.Text = main.CodeBox.Text & vbCrLf & "PLAYER.SET_PLAYER_MODEL(player, GAMEPLAY.GET_HASH_KEY(""s_f_y_factory_01""))"
 
         Me.Close()
     End Sub
 
     Private Sub janitorModel_Click(sender As Object, e As EventArgs) Handles janitorModel.Click
-        Dim CodeText As String
-
-        CodeText = main.CodeBox.Text & vbCrLf & "PLAYER.SET_PLAYER_MODEL(player, GAMEPLAY.GET_HASH_KEY(""s_m_m_janitor""))"
-
-        main.CodeBox.Text = CodeText
+        main.CodeBox.Text = main.CodeBox.Text & vbCrLf & "PLAYER.SET_PLAYER_MODEL(player, GAMEPLAY.GET_HASH_KEY(""s_m_m_janitor""))"
 
         Me.Close()
     End Sub

@@ -9,27 +9,19 @@ Public Class startLUAwin
     End Sub
 
     Private Sub insPlayerVar_Click(sender As Object, e As EventArgs) Handles insPlayerVar.Click
-        Dim TextBuilder As String
-        TextBuilder = main.CodeBox.Text & vbNewLine & "local player = PLAYER.GET_PLAYER_PED(playerID)" & vbNewLine & "local playerPedID = PLAYER.PLAYER_PED_ID(player)"
-        main.CodeBox.Text = TextBuilder
+        main.CodeBox.Text = main.CodeBox.Text & vbNewLine & "local player = PLAYER.GET_PLAYER_PED(playerID)" & vbNewLine & "local playerPedID = PLAYER.PLAYER_PED_ID(player)"
     End Sub
 
     Private Sub insVehVar_Click(sender As Object, e As EventArgs) Handles insVehVar.Click
-        Dim TextBuilder As String
-        TextBuilder = main.CodeBox.Text & vbNewLine & "local currentVehicle = PED.GET_VEHICLE_PED_IS_USING(player)" & vbNewLine & "local vehicleSpeed = ENTITY.GET_ENTITY_SPEED(currentVehicle)"
-        main.CodeBox.Text = TextBuilder
+        main.CodeBox.Text = main.CodeBox.Text & vbNewLine & "local currentVehicle = PED.GET_VEHICLE_PED_IS_USING(player)" & vbNewLine & "local vehicleSpeed = ENTITY.GET_ENTITY_SPEED(currentVehicle)"
     End Sub
 
     Private Sub endLUAFunc_Click(sender As Object, e As EventArgs) Handles endLUAFunc.Click
-        Dim TextBuilder As String
-        TextBuilder = main.CodeBox.Text & vbNewLine & vbNewLine & "end" & vbNewLine & vbNewLine & "return modname"
-        main.CodeBox.Text = TextBuilder
+        main.CodeBox.Text = main.CodeBox.Text & vbNewLine & vbNewLine & "end" & vbNewLine & vbNewLine & "return modname"
     End Sub
 
     Private Sub resetCode_Click(sender As Object, e As EventArgs) Handles resetCode.Click
-        Dim TextBuilder As String
-        TextBuilder = "-- Mod Name by Author, v1" & vbNewLine & "local modname = {}" & vbNewLine & vbNewLine & "function modname.tick()" & vbNewLine & "local playerID = PLAYER.PLAYER_ID()" & vbNewLine
-        main.CodeBox.Text = TextBuilder
+        main.CodeBox.Text = "-- Mod Name by Author, v1" & vbNewLine & "local modname = {}" & vbNewLine & vbNewLine & "function modname.tick()" & vbNewLine & "local playerID = PLAYER.PLAYER_ID()" & vbNewLine
     End Sub
 
     Private Sub startLUAwin_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
@@ -174,16 +166,12 @@ Public Class startLUAwin
 
     Private Sub playerInvincable_Click(sender As Object, e As EventArgs) Handles playerInvincable.Click
 
-        Dim TextBuilder As String
-        TextBuilder = main.CodeBox.Text & vbNewLine & "PLAYER.SET_PLAYER_INVINCIBLE(player, true)"
-        main.CodeBox.Text = TextBuilder
+        main.CodeBox.Text = main.CodeBox.Text & vbNewLine & "PLAYER.SET_PLAYER_INVINCIBLE(player, true)"
     End Sub
 
     Private Sub explodeVeh_Click(sender As Object, e As EventArgs) Handles explodeVeh.Click
 
-        Dim TextBuilder As String
-        TextBuilder = main.CodeBox.Text & vbNewLine & "VEHICLE.EXPLODE_VEHICLE(currentVehicle)"
-        main.CodeBox.Text = TextBuilder
+        main.CodeBox.Text = main.CodeBox.Text & vbNewLine & "VEHICLE.EXPLODE_VEHICLE(currentVehicle)"
     End Sub
 
     Private Sub debugScript_Click(sender As Object, e As EventArgs) Handles debugScript.Click

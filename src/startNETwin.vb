@@ -128,7 +128,7 @@ Public Class startNETwin
     End Sub
 
     Private Sub startScript_Click(sender As Object, e As EventArgs) Handles startScript.Click
-        Dim ahhhhhh As String = "using GTA; // This is a reference that is needed! do not edit this
+        main.CodeBox.Text = "using GTA; // This is a reference that is needed! do not edit this
 using GTA.Native; // This is a reference that is needed! do not edit this
 using System; // This is a reference that is needed! do not edit this
 using System.Windows.Forms; // This is a reference that is needed! do not edit this
@@ -159,25 +159,21 @@ namespace ModName
             {
             
             "
-        main.CodeBox.Text = ahhhhhh
     End Sub
 
     Private Sub endLUAFunc_Click(sender As Object, e As EventArgs) Handles endLUAFunc.Click
-        Dim ahhhhhh As String = main.CodeBox.Text + vbCrLf + "            }
+        main.CodeBox.Text = main.CodeBox.Text + vbCrLf + "            }
         }
     }
 }"
-        main.CodeBox.Text = ahhhhhh
     End Sub
 
     Private Sub insVehVar_Click(sender As Object, e As EventArgs) Handles insVehVar.Click
-        Dim ahhhhhh As String = main.CodeBox.Text + vbCrLf + "            Vehicle veh = Game.Player.Character.CurrentVehicle; // vehicle variable"
-        main.CodeBox.Text = ahhhhhh
+        main.CodeBox.Text = main.CodeBox.Text + vbCrLf + "            Vehicle veh = Game.Player.Character.CurrentVehicle; // vehicle variable"
     End Sub
 
     Private Sub insPlayerVar_Click(sender As Object, e As EventArgs) Handles insPlayerVar.Click
-        Dim ahhhhh As String = main.CodeBox.Text + vbCrLf + "            Ped player = Game.Player.Character; // player variable"
-        main.CodeBox.Text = ahhhhh
+        main.CodeBox.Text = main.CodeBox.Text + vbCrLf + "            Ped player = Game.Player.Character; // player variable"
     End Sub
 
     Private Sub changeModel_Click(sender As Object, e As EventArgs) Handles changeModel.Click
@@ -185,13 +181,11 @@ namespace ModName
     End Sub
 
     Private Sub playerInvincable_Click(sender As Object, e As EventArgs) Handles playerInvincable.Click
-        Dim ahhh As String = main.CodeBox.Text + vbCrLf + "            player.IsInvincible = true; // set invincible"
-        main.CodeBox.Text = ahhh
+        main.CodeBox.Text = main.CodeBox.Text + vbCrLf + "            player.IsInvincible = true; // set invincible"
     End Sub
 
     Private Sub explodeVeh_Click(sender As Object, e As EventArgs) Handles explodeVeh.Click
-        Dim ahh As String = main.CodeBox.Text + vbCrLf + "            veh.Explode(); // explode vehicle"
-        main.CodeBox.Text = ahh
+        main.CodeBox.Text = main.CodeBox.Text + vbCrLf + "            veh.Explode(); // explode vehicle"
     End Sub
 
     Private Sub setWantedLvl_Click(sender As Object, e As EventArgs) Handles setWantedLvl.Click
@@ -200,7 +194,7 @@ namespace ModName
     End Sub
 
     Private Sub resetCode_Click(sender As Object, e As EventArgs) Handles resetCode.Click
-        Dim ahh As String = "using GTA; // This is a reference that is needed! do not edit this
+        main.CodeBox.Text = "using GTA; // This is a reference that is needed! do not edit this
 using GTA.Native; // This is a reference that is needed! do not edit this
 using System; // This is a reference that is needed! do not edit this
 using System.Windows.Forms; // This is a reference that is needed! do not edit this
@@ -231,6 +225,5 @@ namespace ModName
             {
             
             "
-        main.CodeBox.Text = ahh
     End Sub
 End Class

@@ -33,10 +33,8 @@ Public Class wantedLevelForm
     End Sub
 
     Private Sub insertLevel_Click(sender As Object, e As EventArgs) Handles insertLevel.Click
-        Dim codeCopy As String
         ' Appends on a new line below the existing editor text, using the box text as typed.
-        codeCopy = main.CodeBox.Text & vbNewLine & "PLAYER.SET_PLAYER_WANTED_LEVEL(player, " & wantedAmount.Text & ", true)"
-        main.CodeBox.Text = codeCopy
+        main.CodeBox.Text = main.CodeBox.Text & vbNewLine & "PLAYER.SET_PLAYER_WANTED_LEVEL(player, " & wantedAmount.Text & ", true)"
         Me.Close()
     End Sub
 

@@ -33,10 +33,8 @@ Public Class wantedLevelNET
     End Sub
 
     Private Sub insertLevel_Click(sender As Object, e As EventArgs) Handles insertLevel.Click
-        Dim codeCopy As String
         ' Appends the statement on its own line after the editor text, with the box text as typed.
-        codeCopy = main.CodeBox.Text & vbNewLine & "Game.Player.WantedLevel = " & wantedAmount.Text & ";"
-        main.CodeBox.Text = codeCopy
+        main.CodeBox.Text = main.CodeBox.Text & vbNewLine & "Game.Player.WantedLevel = " & wantedAmount.Text & ";"
         Me.Close()
     End Sub
 
