@@ -40,7 +40,6 @@ Public Class main
             temp.X = Me.Location.X + (e.X - MouseDownX)
             temp.Y = Me.Location.Y + (e.Y - MouseDownY)
             Me.Location = temp
-            temp = Nothing
         End If
     End Sub
 

@@ -116,7 +116,7 @@ Public Class saveFile
 
     Private Sub saveFile_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
         If Me.IsFormBeingDragged Then
-            Dim temp As Point = New Point
+            Dim temp As Point
             temp = Me.Location
             ' MouseDownX/Y are client coordinates at the press, so moving the form by the
             ' pointer's offset keeps it under the cursor. Pressed at (10,5) and moved to (14,5)
@@ -124,7 +124,6 @@ Public Class saveFile
             temp.X += e.X - Me.MouseDownX
             temp.Y += e.Y - Me.MouseDownY
             Me.Location = temp
-            temp = Nothing
         End If
     End Sub
 End Class

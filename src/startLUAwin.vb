@@ -45,7 +45,6 @@ Public Class startLUAwin
             temp.X += (e.X - MouseDownX)
             temp.Y += (e.Y - MouseDownY)
             Me.Location = temp
-            temp = Nothing
         End If
     End Sub
 

@@ -28,7 +28,6 @@ Public Class wantedLevelForm
             Temp.X += e.X - MouseDownX
             Temp.Y += e.Y - MouseDownY
             Me.Location = Temp
-            Temp = Nothing
         End If
     End Sub
 
