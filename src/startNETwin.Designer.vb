@@ -22,7 +22,7 @@ Partial Class startNETwin
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.endLUAFunc = New System.Windows.Forms.Button()
+        Me.endScript = New System.Windows.Forms.Button()
         Me.resetCode = New System.Windows.Forms.Button()
         Me.insVehVar = New System.Windows.Forms.Button()
         Me.insPlayerVar = New System.Windows.Forms.Button()
@@ -47,15 +47,15 @@ Partial Class startNETwin
         CType(Me.btnClose, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'endLUAFunc
+        'endScript
         '
-        Me.endLUAFunc.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.endLUAFunc.Location = New System.Drawing.Point(22, 88)
-        Me.endLUAFunc.Name = "endLUAFunc"
-        Me.endLUAFunc.Size = New System.Drawing.Size(135, 23)
-        Me.endLUAFunc.TabIndex = 4
-        Me.endLUAFunc.Text = "End Script"
-        Me.endLUAFunc.UseVisualStyleBackColor = True
+        Me.endScript.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.endScript.Location = New System.Drawing.Point(22, 88)
+        Me.endScript.Name = "endScript"
+        Me.endScript.Size = New System.Drawing.Size(135, 23)
+        Me.endScript.TabIndex = 4
+        Me.endScript.Text = "End Script"
+        Me.endScript.UseVisualStyleBackColor = True
         '
         'resetCode
         '
@@ -273,7 +273,7 @@ Partial Class startNETwin
         Me.Controls.Add(Me.setWantedLvl)
         Me.Controls.Add(Me.insPlayerVar)
         Me.Controls.Add(Me.insVehVar)
-        Me.Controls.Add(Me.endLUAFunc)
+        Me.Controls.Add(Me.endScript)
         Me.Controls.Add(Me.btnClose)
         Me.Controls.Add(Me.resetCode)
         Me.Controls.Add(Me.startScript)
@@ -289,7 +289,7 @@ Partial Class startNETwin
     Friend WithEvents insVehVar As Button
     Friend WithEvents insPlayerVar As Button
     Friend WithEvents startScript As Button
-    Friend WithEvents endLUAFunc As Button
+    Friend WithEvents endScript As Button
     Friend WithEvents resetCode As Button
     Friend WithEvents btnClose As PictureBox
     Friend WithEvents explodeVeh As Button

@@ -62,11 +62,11 @@ Public Class startNETwin
         Panel1.Hide()
     End Sub
 
-    Private Sub endLUAFunc_MouseEnter(sender As Object, e As EventArgs) Handles endLUAFunc.MouseEnter
+    Private Sub endScript_MouseEnter(sender As Object, e As EventArgs) Handles endScript.MouseEnter
         Panel2.Show()
     End Sub
 
-    Private Sub endLUAFunc_MouseLeave(sender As Object, e As EventArgs) Handles endLUAFunc.MouseLeave
+    Private Sub endScript_MouseLeave(sender As Object, e As EventArgs) Handles endScript.MouseLeave
         Panel2.Hide()
     End Sub
 
@@ -160,7 +160,7 @@ namespace ModName
             "
     End Sub
 
-    Private Sub endLUAFunc_Click(sender As Object, e As EventArgs) Handles endLUAFunc.Click
+    Private Sub endScript_Click(sender As Object, e As EventArgs) Handles endScript.Click
         main.CodeBox.Text = main.CodeBox.Text + vbCrLf + "            }
         }
     }

@@ -107,7 +107,7 @@ Public Class ScriptWindowTests
         net.insVehVar.PerformClick()
         net.playerInvincable.PerformClick()
         net.explodeVeh.PerformClick()
-        net.endLUAFunc.PerformClick()
+        net.endScript.PerformClick()
 
         Assert.Equal(template & vbCrLf &
                      "            Ped player = Game.Player.Character; // player variable" & vbCrLf &
