@@ -154,13 +154,13 @@ Public Class startLUAwin
     End Sub
 
     Private Sub setWantedLvl_Click(sender As Object, e As EventArgs) Handles setWantedLvl.Click
-        Dim nwin As New wantedLevelForm
-        nwin.Show()
+        Dim wantedLevel As New wantedLevelForm
+        wantedLevel.Show()
     End Sub
 
     Private Sub changeModel_Click(sender As Object, e As EventArgs) Handles changeModel.Click
-        Dim Cwin As New playerModel
-        Cwin.Show()
+        Dim model As New playerModel
+        model.Show()
     End Sub
 
     Private Sub playerInvincable_Click(sender As Object, e As EventArgs) Handles playerInvincable.Click
