@@ -126,8 +126,8 @@ Public Class startNETwin
         Panel9.Hide()
     End Sub
 
-    Private Sub startScript_Click(sender As Object, e As EventArgs) Handles startScript.Click
-        main.CodeBox.Text = "using GTA; // This is a reference that is needed! do not edit this
+    ' The C# script that Start Script and Reset Code write.
+    Private Const ScriptTemplate As String = "using GTA; // This is a reference that is needed! do not edit this
 using GTA.Native; // This is a reference that is needed! do not edit this
 using System; // This is a reference that is needed! do not edit this
 using System.Windows.Forms; // This is a reference that is needed! do not edit this
@@ -158,6 +158,9 @@ namespace ModName
             {
             
             "
+
+    Private Sub startScript_Click(sender As Object, e As EventArgs) Handles startScript.Click
+        main.CodeBox.Text = ScriptTemplate
     End Sub
 
     Private Sub endScript_Click(sender As Object, e As EventArgs) Handles endScript.Click
@@ -193,36 +196,6 @@ namespace ModName
     End Sub
 
     Private Sub resetCode_Click(sender As Object, e As EventArgs) Handles resetCode.Click
-        main.CodeBox.Text = "using GTA; // This is a reference that is needed! do not edit this
-using GTA.Native; // This is a reference that is needed! do not edit this
-using System; // This is a reference that is needed! do not edit this
-using System.Windows.Forms; // This is a reference that is needed! do not edit this
-
-
-namespace ModName
-{
-    public class ModName : Script // declare Modname as a script
-    {
-        public bool active = false; // active variable to control mod state
-       
-        
-        public ModName() // main function
-        {
-            Tick += OnTick;
-            KeyDown += OnKeyDown;
-        }
-        private void OnKeyDown(object sender, KeyEventArgs e)
-        {
-           if (e.KeyCode == Keys.EDITME) // Change EDITME to a key for activation (Example: Keys.O).
-            {
-                active = true;
-            }
-        }
-        private void OnTick(object sender, EventArgs e) // This is where most of your script goes
-        {
-            if (active == true) 
-            {
-            
-            "
+        main.CodeBox.Text = ScriptTemplate
     End Sub
 End Class
